@@ -111,7 +111,7 @@ Namespace DraviRix
 
         Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
             Me.CenterToScreen()
-            WMappa = Environment.CurrentDirectory.ToUpper
+            WMappa = Environment.CurrentDirectory
             WTxtSkra = WMappa.Trim & "\TalnefenXML.ini"
             WIniSkraTil = "J"
             Try
@@ -249,7 +249,7 @@ Namespace DraviRix
                             labelAfdrif.Visible = False
                         End If
                         If HelperFunctions.CompareStrings(WSvarGrunn.DagsAfdrifa.Trim, " ") <> 0 Then
-                            textAfdrifSkyr.Text = WSvarGrunn.Afdrif.Trim
+                            textAfdrifSkyr.Text = WSvarGrunn.DagsAfdrifa.Trim
                             textAfdrifSkyr.Visible = True
                             LabelAfdrifSkyr.Visible = True
                         Else
@@ -843,7 +843,7 @@ Namespace DraviRix
                 frm.mRRN1 = rec.mRRN1
             End Sub
 
-            Friend Overrides Sub ClearMemFileFmt(ByVal tExceptKeys As Boolean, ByVal tIsFirst As Boolean)
+            Friend Sub ClearMemFileFmt(ByVal tExceptKeys As Boolean, ByVal tIsFirst As Boolean)
                 Dim frm As Form1 = parent
                 If tIsFirst Then
                     frm.mKenni = "          "
@@ -937,7 +937,7 @@ Namespace DraviRix
                 frm.nRRN1 = rec.nRRN1
             End Sub
 
-            Friend Overrides Sub ClearMemFile2Fmt(ByVal tExceptKeys As Boolean, ByVal tIsFirst As Boolean)
+            Friend Sub ClearMemFile2Fmt(ByVal tExceptKeys As Boolean, ByVal tIsFirst As Boolean)
                 Dim frm As Form1 = parent
                 If tIsFirst Then
                     frm.nKenni = "           "

@@ -11,5 +11,14 @@ Namespace DraviRix
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://xml.valnero.example/talnefen/service.asmx")>  _
+        Public ReadOnly Property TalnefenXML() As String
+            Get
+                Return CType(Me("TalnefenXML"), String)
+            End Get
+        End Property
     End Class
 End Namespace

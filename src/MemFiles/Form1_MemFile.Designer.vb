@@ -1,4 +1,4 @@
-Namespace MemFiles
+Namespace DraviRix
 
     <Serializable(),  _
      System.ComponentModel.ToolboxItem(False)>  _
@@ -56,7 +56,7 @@ Namespace MemFiles
             "  </xs:element>" & vbCrLf &
             "</xs:schema>"
 
-        Public mFileMem As MemFileFmt
+        Public FmtRecord As MemFileFmt
 
         Public Sub New()
             MyBase.New("Form1_MemFile")
@@ -67,7 +67,7 @@ Namespace MemFiles
         End Sub
 
         Public Overrides Sub InitializeFormats()
-            mFileMem = New MemFileFmt(Me.Tables("MemFileFmt"), Me)
+            FmtRecord = New MemFileFmt(Me.Tables("MemFileFmt"), Me)
         End Sub
 
         Public Overrides Sub Initialize()

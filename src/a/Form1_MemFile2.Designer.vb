@@ -9,7 +9,7 @@ Imports System.Xml.Serialization
 Imports ASNA.DataGate.Client
 Imports ASNA.DataGate.Common
 
-Namespace a
+Namespace DraviRix
     <Serializable(), ToolboxItem(False)> Public Class Form1_MemFile2
         Inherits AdgDataSet
 
@@ -85,13 +85,13 @@ Namespace a
             "  </xs:element>" & vbCrLf & _
             "</xs:schema>"
 
-        Public gv As MemFile2Fmt
+        Public FmtRecord As MemFile2Fmt
 
         <Serializable()> _
         Public Class MemFile2Fmt
             Inherits AdgTable
 
-            <FieldType(DataTypes.Char), VectorLength(11), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(11), Direction(6)> _
             Public Property nKenni As String
                 Get
                     Return DirectCast(Me.Row.Item(0), String)
@@ -102,7 +102,7 @@ Namespace a
             End Property
 
 
-            <FieldType(DataTypes.Char), VectorLength(31), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(31), Direction(6)> _
             Public Property nNafn As String
                 Get
                     Return DirectCast(Me.Row.Item(1), String)
@@ -113,7 +113,7 @@ Namespace a
             End Property
 
 
-            <FieldType(DataTypes.Char), VectorLength(21), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(21), Direction(6)> _
             Public Property nHeimili As String
                 Get
                     Return DirectCast(Me.Row.Item(2), String)
@@ -124,7 +124,7 @@ Namespace a
             End Property
 
 
-            <FieldType(DataTypes.Char), VectorLength(3), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(3), Direction(6)> _
             Public Property nPonr As String
                 Get
                     Return DirectCast(Me.Row.Item(3), String)
@@ -135,7 +135,7 @@ Namespace a
             End Property
 
 
-            <FieldType(DataTypes.Char), VectorLength(25), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(25), Direction(6)> _
             Public Property nPost As String
                 Get
                     Return DirectCast(Me.Row.Item(4), String)
@@ -146,7 +146,7 @@ Namespace a
             End Property
 
 
-            <FieldType(DataTypes.Char), VectorLength(3), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(3), Direction(6)> _
             Public Property nAldur As String
                 Get
                     Return DirectCast(Me.Row.Item(5), String)
@@ -157,7 +157,7 @@ Namespace a
             End Property
 
 
-            <FieldType(DataTypes.Char), VectorLength(3), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(3), Direction(6)> _
             Public Property nKyn As String
                 Get
                     Return DirectCast(Me.Row.Item(6), String)
@@ -168,7 +168,7 @@ Namespace a
             End Property
 
 
-            <FieldType(DataTypes.Char), VectorLength(30), Direction(6)> _
+            <FieldType(DataTypes.Character), VectorLength(30), Direction(6)> _
             Public Property nKynLys As String
                 Get
                     Return DirectCast(Me.Row.Item(7), String)
@@ -199,7 +199,7 @@ Namespace a
         End Sub
 
         Public Overrides Sub InitializeFormats()
-            Me.gv = New MemFile2Fmt(Me.Tables("MemFile2Fmt"), Me)
+            Me.FmtRecord = New MemFile2Fmt(Me.Tables("MemFile2Fmt"), Me)
         End Sub
 
         Public Overrides Sub Initialize()

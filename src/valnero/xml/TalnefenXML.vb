@@ -83,7 +83,7 @@ Namespace valnero.xml
             ' Runs before the address is assigned. Anything set up here is in place before the Url
             ' setter runs its credential check.
             Me.InitializeMembers()
-            Me.Url = "https://xml.valnero.example/talnefen/service.asmx"
+            Me.Url = Global.DraviRix.Settings.Default.TalnefenXML
             ' The Url assignment above already went through the shadowing setter. The previous
             ' base address was not a local one, so that setter changed nothing. This branch
             ' decides the starting credential mode. A local address turns default credentials on
