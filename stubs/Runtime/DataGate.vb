@@ -65,45 +65,28 @@ Namespace ASNA.DataGate.Client
         Public Property Row() As DataRow
     End Class
 
+    ' The field attributes describe a format's fields; nothing in the program reads them back.
     Public Class FieldTypeAttribute
         Inherits Attribute
-
-        Public ReadOnly FieldType As ASNA.DataGate.Common.DataTypes
-
         Public Sub New(ByVal tFieldType As ASNA.DataGate.Common.DataTypes)
-            FieldType = tFieldType
         End Sub
     End Class
 
     Public Class DirectionAttribute
         Inherits Attribute
-
-        Public ReadOnly Direction As Integer
-
         Public Sub New(ByVal tDirection As Integer)
-            Direction = tDirection
         End Sub
     End Class
 
     Public Class VectorLengthAttribute
         Inherits Attribute
-
-        Public ReadOnly Length As Integer
-
         Public Sub New(ByVal tLength As Integer)
-            Length = tLength
         End Sub
     End Class
 
     Public Class FixedDecimalAttribute
         Inherits Attribute
-
-        Public ReadOnly Precision As Integer
-        Public ReadOnly Scale As Integer
-
         Public Sub New(ByVal tPrecision As Integer, ByVal tScale As Integer)
-            Precision = tPrecision
-            Scale = tScale
         End Sub
     End Class
 

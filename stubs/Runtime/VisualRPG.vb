@@ -7,13 +7,10 @@ Imports ASNA.DataGate.Client
 
 Namespace ASNA.VisualRPG.Runtime
 
+    ' The field and data-structure attributes describe RPG types; nothing in the program reads them back.
     Public Class CharTypeAttribute
         Inherits Attribute
-
-        Public ReadOnly Length As Integer
-
         Public Sub New(ByVal tLength As Integer)
-            Length = tLength
         End Sub
     End Class
 
@@ -24,44 +21,25 @@ Namespace ASNA.VisualRPG.Runtime
             Packed
         End Enum
 
-        Public ReadOnly Precision As Integer
-        Public ReadOnly Scale As Integer
-        Public ReadOnly Kind As DecimalKind
-
         Public Sub New(ByVal tPrecision As Integer, ByVal tScale As Integer, ByVal tKind As DecimalKind)
-            Precision = tPrecision
-            Scale = tScale
-            Kind = tKind
         End Sub
     End Class
 
     Public Class DateTimeTypeAttribute2
         Inherits Attribute
-
-        Public ReadOnly Values As Integer()
-
         Public Sub New(ByVal tType As Integer, ByVal tFormat As Integer, ByVal tSeparator As Integer)
-            Values = New Integer() {tType, tFormat, tSeparator}
         End Sub
     End Class
 
     Public Class DSLengthAttribute
         Inherits Attribute
-
-        Public ReadOnly Length As Integer
-
         Public Sub New(ByVal tLength As Integer)
-            Length = tLength
         End Sub
     End Class
 
     Public Class DSBufferLengthAttribute
         Inherits Attribute
-
-        Public ReadOnly Length As Integer
-
         Public Sub New(ByVal tLength As Integer)
-            Length = tLength
         End Sub
     End Class
 
@@ -190,11 +168,9 @@ Namespace ASNA.VisualRPG.Runtime
     ''' </summary>
     Public MustInherit Class MemoryFile
 
-        Private ReadOnly fileName As String
         Private buffer As AdgDataSet
 
         Protected Sub New(ByVal tFileName As String)
-            fileName = tFileName
         End Sub
 
         Public ReadOnly Property DataSet() As AdgDataSet
