@@ -65,9 +65,13 @@ Public Class LookupTests
         End Using
     End Sub
 
+    ''' <summary>The column's cells in every row that the grid shows.</summary>
+    Private Shared Function Cells(ByVal driver As FormDriver, ByVal grid As String, ByVal column As String) As List(Of String)
+        Return (From row As DataGridViewRow In driver.Find(Of DataGridView)(grid).Rows Select Convert.ToString(row.Cells(column).Value)).ToList()
+    End Function
+
     Private Shared Function Names(ByVal driver As FormDriver) As List(Of String)
-        Dim table As DataTable = CType(driver.Find(Of DataGridView)("GridNafnalisti").DataSource, DataTable)
-        Return If(table Is Nothing, New List(Of String), (From row As DataRow In table.Rows Select CStr(row("mNafn"))).ToList())
+        Return Cells(driver, "GridNafnalisti", "wNafn")
     End Function
 
     <Fact>
@@ -109,12 +113,13 @@ Public Class LookupTests
     Public Sub HouseholdListFillsTheGridThroughMemFile2()
         Using driver As New FormDriver()
             driver.SelectTab(2)
+            driver.Type("IOKENN", "2503779999")
+            driver.Click("BtnGET")
             driver.Type("IOKENN", "1107659999")
             driver.Click("BtnGET")
-            Dim table As DataTable = CType(driver.Find(Of DataGridView)("GridLogheimili").DataSource, DataTable)
-            Assert.Equal({"Anna Jónsdóttir", "Guðrún Sigurðardóttir", "Jón Jónsson", "Sigurður Jónsson"}, From row As DataRow In table.Rows Select CStr(row("nNafn")))
-            Assert.Equal("050362-9999", table.Rows(2)("nKenni"))
-            Assert.Equal("Karl", table.Rows(2)("nKynLys"))
+            Assert.Equal({"Anna Jónsdóttir", "Guðrún Sigurðardóttir", "Jón Jónsson", "Sigurður Jónsson"}, Cells(driver, "GridLogheimili", "zNafn").Select(Function(name) name.Trim()))
+            Assert.Equal("050362-9999", Cells(driver, "GridLogheimili", "zKenni")(2))
+            Assert.Equal("Karl", Cells(driver, "GridLogheimili", "zKynLys")(2).Trim())
             driver.Type("IOKENN", "0000000000")
             driver.Click("BtnGET")
             Assert.Equal("Kennitalan 0000000000 fannst ekki í þjóðskrá", driver.Text("LblMsg"))
@@ -144,7 +149,7 @@ Public Class LookupTests
             driver.Type("IOKENN", "1107659999")
             driver.Click("BtnGET")
             Dim line As String = Nothing
-            Assert.NotNull(driver.ReadMessage(Sub() line = driver.Copy("GridLogheimili", 1, "mnu2AfritaLinu")))
+            Assert.Equal("4", driver.ReadMessage(Sub() line = driver.Copy("GridLogheimili", 1, "mnu2AfritaLinu")))
             Assert.Equal("110765-9999  Guðrún Sigurðardóttir   Laugavegur 12   101   Reykjavík", line)
             Assert.Equal("220992-0099", driver.Copy("GridLogheimili", 3, "mnu2AfritaKtolu"))
             Assert.Equal("Sigurður Jónsson", driver.Copy("GridLogheimili", 3, "mnu2AfritaNafn").Trim())

@@ -267,6 +267,7 @@ Namespace DraviRix
             '
             'GridNafnalisti
             '
+            Me.GridNafnalisti.AllowUserToAddRows = False
             Me.GridNafnalisti.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                 Or System.Windows.Forms.AnchorStyles.Left) _
                 Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -821,6 +822,7 @@ Namespace DraviRix
             '
             'GridLogheimili
             '
+            Me.GridLogheimili.AllowUserToAddRows = False
             Me.GridLogheimili.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                 Or System.Windows.Forms.AnchorStyles.Left) _
                 Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
