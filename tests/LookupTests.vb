@@ -149,7 +149,7 @@ Public Class LookupTests
             driver.Type("IOKENN", "1107659999")
             driver.Click("BtnGET")
             Dim line As String = Nothing
-            Assert.Equal("4", driver.ReadMessage(Sub() line = driver.Copy("GridLogheimili", 1, "mnu2AfritaLinu")))
+            Assert.Null(driver.ReadMessage(Sub() line = driver.Copy("GridLogheimili", 1, "mnu2AfritaLinu")))
             Assert.Equal("110765-9999  Guðrún Sigurðardóttir   Laugavegur 12   101   Reykjavík", line)
             Assert.Equal("220992-0099", driver.Copy("GridLogheimili", 3, "mnu2AfritaKtolu"))
             Assert.Equal("Sigurður Jónsson", driver.Copy("GridLogheimili", 3, "mnu2AfritaNafn").Trim())

@@ -207,7 +207,7 @@ Namespace DraviRix
             ElseIf (tabControl1.SelectedIndex = 0 OrElse tabControl1.SelectedIndex = 2) AndAlso HelperFunctions.CompareStrings(IOKENN.Text, " ") <> 0 AndAlso IOKENN.Text.Length <> 10 Then
                 MessageBox.Show(Me, "Kennitala ekki nógu löng...", "Villa - kennitala röng !", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 IOKENN.Focus()
-            ElseIf (tabControl1.SelectedIndex = 0 OrElse tabControl1.SelectedIndex = 2) AndAlso HelperFunctions.CompareStrings(IOKENN.Text, " ") <> 0 AndAlso IOKENN.Text.Length = 10 AndAlso (HelperFunctions.CompareStrings(IOKENN.Text, "0000000000") < 0 OrElse HelperFunctions.CompareStrings(IOKENN.Text, "9999999999") > 0) Then
+            ElseIf (tabControl1.SelectedIndex = 0 OrElse tabControl1.SelectedIndex = 2) AndAlso HelperFunctions.CompareStrings(IOKENN.Text, " ") <> 0 AndAlso IOKENN.Text.Length = 10 AndAlso Not IOKENN.Text Like "##########" Then
                 MessageBox.Show(Me, "Kennitala má ekki hafa bókstafi.", "Villa - kennitala röng !", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 IOKENN.Focus()
             ElseIf tabControl1.SelectedIndex = 1 AndAlso HelperFunctions.CompareStrings(IONAFN.Text, " ") = 0 Then
@@ -414,7 +414,6 @@ Namespace DraviRix
         End Sub
 
         Private Sub mnu2AfritaLinu_Click(sender As Object, e As EventArgs) Handles mnu2AfritaLinu.Click
-            MessageBox.Show(Me, GridLogheimili.RowCount.ToString, "", MessageBoxButtons.OK, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
             cRRN1 = FixedDecimal.Truncate(AVRConvert.ToDecimal(GridLogheimili.SelectedRows(0).Cells("zRRN1").Value.ToString), 3, 0, False)
             nFile.ChainRRN("*FILE", AVRConvert.ToInt32(cRRN1), False)
             Clipboard.SetDataObject(nKenni & "  " & nNafn.Trim & "   " & nHeimili.Trim & "   " & nPonr.Trim & "   " & nPost.Trim)
