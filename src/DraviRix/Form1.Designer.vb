@@ -948,7 +948,7 @@ Namespace DraviRix
             '
             Me.Mnu2Afrita.ImageScalingSize = New System.Drawing.Size(20, 20)
             Me.Mnu2Afrita.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu2AfritaLinu, Me.mnu2AfritaKtolu, Me.mnu2AfritaNafn, Me.mnu2Afritaktoluognafn, Me.mnu2AfritaHeimili})
-            Me.Mnu2Afrita.Name = "MnuAfrita"
+            Me.Mnu2Afrita.Name = "Mnu2Afrita"
             Me.Mnu2Afrita.Size = New System.Drawing.Size(201, 114)
             '
             'mnu2AfritaLinu

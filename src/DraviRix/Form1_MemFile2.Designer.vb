@@ -189,8 +189,8 @@ Namespace DraviRix
                 End Set
             End Property
 
-            Sub New(ByVal e As System.Data.DataTable, ByVal [as] As AdgDataSet)
-                MyBase.New(e, [as])
+            Sub New(ByVal table As System.Data.DataTable, ByVal dataSet As AdgDataSet)
+                MyBase.New(table, dataSet)
             End Sub
         End Class
 
@@ -207,8 +207,8 @@ Namespace DraviRix
             Me.InitializeFormats()
         End Sub
 
-        Protected Sub New(ByVal e As SerializationInfo, ByVal [as] As StreamingContext)
-            MyBase.New(e, [as])
+        Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
+            MyBase.New(info, context)
         End Sub
 
     End Class

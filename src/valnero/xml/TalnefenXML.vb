@@ -18,13 +18,13 @@ Namespace valnero.xml
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         '''<remarks/>
-        Protected flagChars() As Char
+        Protected Indicators() As Char
         
         '''<remarks/>
-        Protected flagCharA As Char
+        Protected Flag1 As Char
         
         '''<remarks/>
-        Protected flagCharB As Char
+        Protected Flag2 As Char
         
         '''<remarks/>
         Private HelloWorldOperationCompleted As System.Threading.SendOrPostCallback
@@ -71,14 +71,14 @@ Namespace valnero.xml
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            flagCharA = Global.Microsoft.VisualBasic.ChrW(48)
-            flagCharB = Global.Microsoft.VisualBasic.ChrW(48)
+            Flag1 = Global.Microsoft.VisualBasic.ChrW(48)
+            Flag2 = Global.Microsoft.VisualBasic.ChrW(48)
             ' An upper bound of 99 gives 100 elements, indexes 0 through 99, which the loop below
             ' covers exactly.
-            ReDim flagChars(99)
+            ReDim Indicators(99)
             Dim i As Long
             For i = 0 To 99
-                flagChars(i) = Global.Microsoft.VisualBasic.ChrW(48)
+                Indicators(i) = Global.Microsoft.VisualBasic.ChrW(48)
             Next
             ' Runs before the address is assigned. Anything set up here is in place before the Url
             ' setter runs its credential check.

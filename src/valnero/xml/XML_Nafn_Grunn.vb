@@ -16,9 +16,9 @@ Namespace valnero.xml
     ComponentModel.DesignerCategoryAttribute("code"), _
     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Nafn_Grunn
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer needs a public parameterless constructor to build this object while
         ''' reading. Adding only constructors with parameters would make the type fail to serialize.
@@ -26,10 +26,10 @@ Namespace valnero.xml
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
         ''' <summary>
         ''' Every value here is a String, dates, ages and codes included, so the serializer does no
@@ -228,7 +228,7 @@ Namespace valnero.xml
         ''' Setters throughout store the incoming value as given. No trimming, validation or case
         ''' change is applied, so whitespace from the payload reaches the caller.
         ''' </summary>
-        Private Sub nuk4()
+        Private Sub InitGlobals()
         End Sub
 
     End Class
@@ -242,9 +242,9 @@ Namespace valnero.xml
 System.ComponentModel.DesignerCategoryAttribute("code"), _
 System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_FYRIRT_Grunn
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer builds instances through this public parameterless constructor, so it must
         ''' stay public and take no arguments.
@@ -252,10 +252,10 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
         Private tegRecField As String
         Public Property TegRec() As String
@@ -464,7 +464,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
 
         End Sub
     End Class
@@ -478,9 +478,9 @@ CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"), _
 System.ComponentModel.DesignerCategoryAttribute("code"), _
 System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_FJOLSK
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer requires this public parameterless constructor to create the object while
         ''' reading.
@@ -488,10 +488,10 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
 
         ''' <summary>
@@ -535,7 +535,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
         End Sub
     End Class
 
@@ -548,19 +548,19 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
     ComponentModel.DesignerCategoryAttribute("code"), _
     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Horfinna_Grunn
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer builds instances through this public parameterless constructor.
         ''' </summary>
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
         Private tegRecField As String
         Public Property TegRec() As String
@@ -689,7 +689,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
 
         End Sub
 
@@ -704,19 +704,19 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
     ComponentModel.DesignerCategoryAttribute("code"), _
     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Utangards_Grunn
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer needs this public parameterless constructor.
         ''' </summary>
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
         Private tegRecField As String
         Public Property TegRec() As String
@@ -878,7 +878,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
 
         End Sub
 
@@ -893,19 +893,19 @@ CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"), _
 ComponentModel.DesignerCategoryAttribute("code"), _
 System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Nafn_Listi
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer builds instances through this public parameterless constructor.
         ''' </summary>
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
 
         ''' <summary>
@@ -963,7 +963,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
 
         End Sub
 
@@ -979,19 +979,19 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
     ComponentModel.DesignerCategoryAttribute("code"), _
     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Nafn_Nanar
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer requires this public parameterless constructor.
         ''' </summary>
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
         Private tegRecField As String
         Public Property TegRec() As String
@@ -1331,7 +1331,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
 
         End Sub
 
@@ -1346,19 +1346,19 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
     ComponentModel.DesignerCategoryAttribute("code"), _
     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Nafn_GrunnE
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer needs this public parameterless constructor.
         ''' </summary>
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
         Private tegRecField As String
         Public Property TegRec() As String
@@ -1553,7 +1553,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
 
         End Sub
 
@@ -1568,19 +1568,19 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
     ComponentModel.DesignerCategoryAttribute("code"), _
     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Nafn_GrunnD
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer requires this public parameterless constructor.
         ''' </summary>
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
 
         Private tegRecField As String
@@ -1799,7 +1799,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
 
         End Sub
 
@@ -1814,19 +1814,19 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
     ComponentModel.DesignerCategoryAttribute("code"), _
     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example")> _
     Public Class XML_Nafn_GrunnC
-        Protected nuk1(99) As Char
-        Protected nuk2 As Char = "0"c
-        Protected nuk3 As Char = "0"c
+        Protected Indicators(99) As Char
+        Protected Flag1 As Char = "0"c
+        Protected Flag2 As Char = "0"c
         ''' <summary>
         ''' XmlSerializer builds instances through this public parameterless constructor.
         ''' </summary>
         Public Sub New()
             Dim i As Int32
             Do While i < 100
-                nuk1(i) = "0"c
+                Indicators(i) = "0"c
                 i = i + 1
             Loop
-            Me.nuk4()
+            Me.InitGlobals()
         End Sub
 
         Private tegRecField As String
@@ -2045,7 +2045,7 @@ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://xml.valnero.example
             End Set
         End Property
 
-        Private Sub nuk4()
+        Private Sub InitGlobals()
         End Sub
 
     End Class
