@@ -557,9 +557,7 @@ Namespace DraviRix
         Private Property Dagdmy() As String
             <CharType(2)>
             Get
-                Dim result As String = "  "
-                result = dagsDMY.Dagdmy
-                Return result
+                Return dagsDMY.Dagdmy
             End Get
             Set(value As String)
                 value = FixedString.AdjustRightLength(value, 2)
@@ -571,9 +569,7 @@ Namespace DraviRix
         Private Property Strik1dmy() As String
             <CharType(1)>
             Get
-                Dim result As String = " "
-                result = dagsDMY.Strik1dmy
-                Return result
+                Return dagsDMY.Strik1dmy
             End Get
             Set(value As String)
                 value = FixedString.AdjustRightLength(value, 1)
@@ -585,9 +581,7 @@ Namespace DraviRix
         Private Property Mandmy() As String
             <CharType(2)>
             Get
-                Dim result As String = "  "
-                result = dagsDMY.Mandmy
-                Return result
+                Return dagsDMY.Mandmy
             End Get
             Set(value As String)
                 value = FixedString.AdjustRightLength(value, 2)
@@ -599,9 +593,7 @@ Namespace DraviRix
         Private Property Strik2dmy() As String
             <CharType(1)>
             Get
-                Dim result As String = " "
-                result = dagsDMY.Strik2dmy
-                Return result
+                Return dagsDMY.Strik2dmy
             End Get
             Set(value As String)
                 value = FixedString.AdjustRightLength(value, 1)
@@ -613,9 +605,7 @@ Namespace DraviRix
         Private Property Ardmy() As String
             <CharType(4)>
             Get
-                Dim result As String = "    "
-                result = dagsDMY.Ardmy
-                Return result
+                Return dagsDMY.Ardmy
             End Get
             Set(value As String)
                 value = FixedString.AdjustRightLength(value, 4)
