@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Threading
 
-''' <summary>Job 10: the access name is kept in TalnefenXML.ini in the working folder across runs.</summary>
+''' <summary>The access name is kept in TalnefenXML.ini in the working folder across runs.</summary>
 Public Class IniFileTests
 
     ''' <summary>Types the name into a window of its own thread (Hætta ends that thread's message loop), and leaves it by Hætta or by closing, with no error message.</summary>

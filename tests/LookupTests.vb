@@ -1,4 +1,4 @@
-''' <summary>Jobs 3 to 8, through the stand-in service: lookups, the name list and its paging, the household list, copying.</summary>
+''' <summary>Through the stand-in service: lookups, the name list and its paging, the household list, copying.</summary>
 Public Class LookupTests
 
     Private Shared Function AgeOf(ByVal born As Date) As String

@@ -1,4 +1,4 @@
-''' <summary>Jobs 1, 2 and 9: the window opens, the tabs switch the inputs, Hreinsa empties them.</summary>
+''' <summary>The window opens, the tabs switch the inputs, Hreinsa empties them.</summary>
 Public Class StartTests
 
     <Fact>
